@@ -34,9 +34,9 @@ Partial Public Class VentCalc13
         Dim g As Decimal
         'Расчетные коэффициенты из номограммы
 
-        f_p = Decimal.Round(s_p / s_u, 2)
-        f_o = Decimal.Round(s_o / s_u, 2)
-        g = Decimal.Round(g_o / g_u, 2)
+        f_p = Decimal.Round(CDec(s_p / s_u), 2)
+        f_o = Decimal.Round(CDec(s_o / s_u), 2)
+        g = Decimal.Round(CDec(g_o / g_u), 2)
         'Начальные условия
         kper = 0
         'Реальные вычисления
@@ -53,9 +53,9 @@ Partial Public Class VentCalc13
         Dim g As Decimal
         'Расчетные коэффициенты из номограммы
 
-        f_p = Decimal.Round(s_p / s_u, 2)
-        f_o = Decimal.Round(s_o / s_u, 2)
-        g = Decimal.Round(g_o / g_u, 2)
+        f_p = Decimal.Round(CDec(s_p / s_u), 2)
+        f_o = Decimal.Round(CDec(s_o / s_u), 2)
+        g = Decimal.Round(CDec(g_o / g_u), 2)
         'Начальные условия
         kper = 0
         'Реальные вычисления
@@ -72,9 +72,9 @@ Partial Public Class VentCalc13
         Dim g As Decimal
         'Расчетные коэффициенты из номограммы
 
-        f_p = Decimal.Round(s_p / s_u, 2)
-        f_o = Decimal.Round(s_o / s_u, 2)
-        g = Decimal.Round(g_o / g_u, 2)
+        f_p = Decimal.Round(CDec(s_p / s_u), 2)
+        f_o = Decimal.Round(CDec(s_o / s_u), 2)
+        g = Decimal.Round(CDec(g_o / g_u), 2)
         'Начальные условия
         kper = 0
         'Реальные вычисления
@@ -91,9 +91,9 @@ Partial Public Class VentCalc13
         Dim g As Decimal
         'Расчетные коэффициенты из номограммы
 
-        f_p = Decimal.Round(s_p / s_u, 2)
-        f_o = Decimal.Round(s_o / s_u, 2)
-        g = Decimal.Round(g_o / g_u, 2)
+        f_p = Decimal.Round(CDec(s_p / s_u), 2)
+        f_o = Decimal.Round(CDec(s_o / s_u), 2)
+        g = Decimal.Round(CDec(g_o / g_u), 2)
         'Начальные условия
         kper = 0
         'Реальные вычисления
@@ -110,9 +110,9 @@ Partial Public Class VentCalc13
         Dim g As Decimal
         'Расчетные коэффициенты из номограммы
 
-        f_p = Decimal.Round(s_p / s_u, 2)
-        f_o = Decimal.Round(s_o / s_u, 2)
-        g = Decimal.Round(g_o / g_u, 2)
+        f_p = Decimal.Round(CDec(s_p / s_u), 2)
+        f_o = Decimal.Round(CDec(s_o / s_u), 2)
+        g = Decimal.Round(CDec(g_o / g_u), 2)
         'Начальные условия
         kper = 0
         'Реальные вычисления
@@ -126,14 +126,14 @@ Partial Public Class VentCalc13
 
         ' ops_45 uses the same expression with 0.171 in place of 0.25; b and h must be nonzero.
         ops = 0.25 * (b / h) ^ 0.25 * (1.07 * 2.7182818 ^ (2 / (2 * r / b + 1)) - 1) ^ 2
-        ops = Decimal.Round(ops, 2)
+        ops = Decimal.Round(CDec(ops), 2)
         ops_90 = ops
     End Function
 
     Private Function ops_45(ByVal b As Integer, ByVal h As Integer, ByVal r As Integer) As Double
         Dim ops As Double
         ops = 0.171 * (b / h) ^ 0.25 * (1.07 * 2.7182818 ^ (2 / (2 * r / b + 1)) - 1) ^ 2
-        ops = Decimal.Round(ops, 2)
+        ops = Decimal.Round(CDec(ops), 2)
         ops_45 = ops
     End Function
 

@@ -347,8 +347,8 @@ Partial Public Class VentCalc13
                 'Первый параметр Fc определяет сечение с грузом, второй G c, третий общий расход
                 'в данном случае он совпадает с G c и последний параметр, собственно, сам расход
                 'в  кубических метра в секунду
-                mes_dk_k.Text = Decimal.Round(kms_dk_k.Text * CDbl(z_dk_k.Text), 1)
-                mes_dk_d.Text = Decimal.Round(kms_dk_d.Text * CDbl(z_dk_d.Text), 1)
+                mes_dk_k.Text = Decimal.Round(CDec(kms_dk_k.Text * CDbl(z_dk_k.Text)), 1)
+                mes_dk_d.Text = Decimal.Round(CDec(kms_dk_d.Text * CDbl(z_dk_d.Text)), 1)
 
             Case 1 '- расчет прямоточного тройника -7
                 kms_dk_k.Text = for_3(Val(s_dk_b.Text), 0, Val(s_dk_a.Text), 0, Val(g_dk.Text)) 'kms для участка-K
@@ -357,8 +357,8 @@ Partial Public Class VentCalc13
                 'Первый параметр Fc определяет сечение с грузом, второй G c, третий общий расход
                 'в данном случае он совпадает с G c и последний параметр, собственно, сам расход
                 'в  кубических метра в секунду
-                mes_dk_k.Text = Decimal.Round(kms_dk_k.Text * CDbl(z_dk_k.Text), 1)
-                mes_dk_d.Text = Decimal.Round(kms_dk_d.Text * CDbl(z_dk_d.Text), 1)
+                mes_dk_k.Text = Decimal.Round(CDec(kms_dk_k.Text * CDbl(z_dk_k.Text)), 1)
+                mes_dk_d.Text = Decimal.Round(CDec(kms_dk_d.Text * CDbl(z_dk_d.Text)), 1)
 
         End Select
 
@@ -466,14 +466,14 @@ Partial Public Class VentCalc13
     Private Sub raschet_op90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles raschet_po90.Click 'расчет элементов раскладки оперенного двойного прямого поворота 90
         If B_PO90.SelectedItem < 0 Or H_PO90.Text = "" Or R_PO90.Text = "" Or z_po.Text = "" Then Exit Sub
         kms_po90.Text = ops_90(B_PO90.SelectedItem, H_PO90.Text, R_PO90.Text)
-        mes_po90.Text = Decimal.Round(kms_po90.Text * CDbl(z_po.Text), 1)
+        mes_po90.Text = Decimal.Round(CDec(kms_po90.Text * CDbl(z_po.Text)), 1)
         msgblack("Расчет произведен!")
     End Sub
 
     Private Sub raschet_op45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles raschet_po45.Click 'расчет элементов раскладки оперенного двойного прямого поворота 45
         If B_PO45.SelectedItem < 0 Or H_PO45.Text = "" Or R_PO45.Text = "" Or z_po.Text = "" Then Exit Sub
         kms_po45.Text = ops_45(B_PO45.SelectedItem, H_PO45.Text, R_PO45.Text)
-        mes_po45.Text = Decimal.Round(kms_po45.Text * CDbl(z_po.Text), 1)
+        mes_po45.Text = Decimal.Round(CDec(kms_po45.Text * CDbl(z_po.Text)), 1)
         msgblack("Расчет произведен!")
     End Sub
 
@@ -611,9 +611,9 @@ Partial Public Class VentCalc13
         ' coefficients are then recomputed by oks_90 and oks_45 and overwritten.
         If kms_ko90.Text = "" Or kms_ko45.Text = "" Or z_ko.Text = "" Then Exit Sub
         kms_ko90.Text = oks_90()
-        mes_ko90.Text = Decimal.Round(kms_ko90.Text * CDbl(z_ko.Text), 1)
+        mes_ko90.Text = Decimal.Round(CDec(kms_ko90.Text * CDbl(z_ko.Text)), 1)
         kms_ko45.Text = oks_45()
-        mes_ko45.Text = Decimal.Round(kms_ko45.Text * CDbl(z_ko.Text), 1)
+        mes_ko45.Text = Decimal.Round(CDec(kms_ko45.Text * CDbl(z_ko.Text)), 1)
 
         msgblack("Расчет произведен!")
     End Sub

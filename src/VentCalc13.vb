@@ -43,6 +43,12 @@ Partial Public Class VentCalc13
     Dim poisk_s(0), poisk_d(0), poisk_db(0) As Integer
     Dim reclam As String = "Vent-Calc V1.3"
     Dim B_ravno_A As Boolean = False
+    Private components As System.ComponentModel.IContainer
+    Dim kr_pr As Byte 'перечень: 1 - круглые, 2 - прямоугольные, 3 - оба, 0 - ни одного
+    'для расчёта ответвлений
+    Dim r_dann8 As String
+    Dim f_vs_pr, f_vs_ot, f_na_pr, f_na_ot As Short
+    Dim min_fp, max_fp, min_fo, max_fo As Decimal
 
     Public Sub New()
         ' The field initializers above run after this call and before InitializeComponent, so the
