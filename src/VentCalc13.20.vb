@@ -163,9 +163,10 @@ Partial Public Class VentCalc13
             If Tips_DT.Rows(Vozd_DT.Rows(k)("b"))("Тип") / Tips_DT.Rows(Vozd_DT.Rows(k)("a"))("Тип") <= Tips_DT.Rows(vv_delitel)("Тип") / 100 Then
                 score = score + 1
             End If
-            ' And binds tighter than Or. Rows 0–19 pass when round ducts are on (kr_pr 1 or 3),
-            ' and rows from 20 on pass when rectangular ducts are on (2 or 3).
-            If k < 20 And (kr_pr = 1 Or kr_pr = 3) Or k > 19 And (kr_pr = 2 Or kr_pr = 3) Then
+            ' And binds tighter than Or. The first Tips_DT.Rows.Count rows are the round ducts and
+            ' pass when round ducts are on (kr_pr 1 or 3); the rectangular rows after them pass
+            ' when rectangular ducts are on (2 or 3).
+            If k < Tips_DT.Rows.Count And (kr_pr = 1 Or kr_pr = 3) Or k >= Tips_DT.Rows.Count And (kr_pr = 2 Or kr_pr = 3) Then
                 score = score + 1
             End If
             ' Every row is reset first, so a row that no longer qualifies loses a u_1 flag set
@@ -411,7 +412,8 @@ Partial Public Class VentCalc13
             Tips_DT.Rows.Add(newRow)
             ' AcceptChanges commits the new row before the size list and filters are rebuilt.
             Tips_DT.AcceptChanges()
-            If CDbl(nestandart.Text) < 630 Then
+            ' A size below the one in the limit's row shifts that row down by one.
+            If CDbl(nestandart.Text) < Tips_DT.Rows(vv_delitel)("Тип") Then
                 vv_delitel = vv_delitel + 1
             End If
             DefoultVozd()

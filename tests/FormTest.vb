@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -21,5 +22,20 @@ Public MustInherit Class FormTest
     ''' <summary>The texts of a list box's items.</summary>
     Protected Shared Function Texts(ByVal box As ListBox) As String()
         Return box.Items.Cast(Of Object)().Select(Function(o) CStr(o).Trim()).ToArray()
+    End Function
+
+    ''' <summary>Raises a control's event the way Windows Forms does, through its On... method.</summary>
+    Protected Shared Sub Raise(ByVal target As Control, ByVal onEvent As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {args})
+    End Sub
+
+    ''' <summary>Runs the message loop (timers included) until done holds, for at most five seconds.</summary>
+    Protected Shared Function Pump(ByVal done As Func(Of Boolean)) As Boolean
+        Dim limit = DateTime.Now.AddSeconds(5)
+        Do Until done() OrElse DateTime.Now > limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return done()
     End Function
 End Class
