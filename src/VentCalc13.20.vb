@@ -433,6 +433,8 @@ Partial Public Class VentCalc13
         bet_8.Hide()
         ' find_tips 2 makes LV_Click do nothing until a panel sets it back to 0 or 1.
         find_tips = 2
+        ' No side from an earlier panel's branch A limits the next duct search.
+        find_sidea = 0
     End Sub
 
     Private Sub hide_bets_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hide_bets.Click

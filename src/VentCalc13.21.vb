@@ -218,11 +218,12 @@ Partial Public Class VentCalc13
 
         max_ind = CShort(ComboBox1.Items.Count - 1)
 
-        ' With no usable duct the form is hidden, but the roughness list below is still filled.
+        ' With no usable duct the fitting panels are hidden, but the roughness list below is still
+        ' filled.
         If max_ind < 0 Then
             MsgBox("Нет доступных воздуховодов для расчета!" & vbCrLf & _
                         "Создайте список доступных воздуховодов!")
-            Me.Hide()
+            hide_bet()
         End If
 
         ComboBox2.Items.Clear()

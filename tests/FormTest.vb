@@ -29,6 +29,23 @@ Public MustInherit Class FormTest
         target.GetType().GetMethod(onEvent, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {args})
     End Sub
 
+    ''' <summary>Runs action and closes each message box it shows; returns how many it showed.</summary>
+    Protected Shared Function MessageBoxes(ByVal action As Action) As Integer
+        Dim shown = 0
+        Using closer As New Timer With {.Interval = 50}
+            AddHandler closer.Tick,
+                Sub()
+                    For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) TypeOf f IsNot VentCalc13).ToList()
+                        shown += 1
+                        box.Close()
+                    Next
+                End Sub
+            closer.Start()
+            action()
+        End Using
+        Return shown
+    End Function
+
     ''' <summary>Runs the message loop (timers included) until done holds, for at most five seconds.</summary>
     Protected Shared Function Pump(ByVal done As Func(Of Boolean)) As Boolean
         Dim limit = DateTime.Now.AddSeconds(5)
