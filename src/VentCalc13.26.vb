@@ -654,7 +654,7 @@ Partial Public Class VentCalc13
     End Sub
 
     Private Sub Label263_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label263.Click
-        CType(System.Windows.Forms.Form.ActiveForm, Form).WindowState = FormWindowState.Minimized
+        Me.WindowState = FormWindowState.Minimized
     End Sub
 
     Private Sub Label305_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label305.Click

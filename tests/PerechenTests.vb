@@ -28,6 +28,8 @@ Public Class PerechenTests
                 Assert.Equal(i = j, panels(j).Visible)
             Next
         Next
+        ' Xvfb has no window manager to iconify the window, so only the call itself is checked.
+        Raise(Label263, "OnClick", EventArgs.Empty)
     End Sub
 
     <Fact>
