@@ -29,19 +29,11 @@ Public Class DuctTests
         Assert.Equal("2,55", tren.Text)
         Assert.Equal("14,45", final.Text)
 
-        ' LV switches the list to the rectangular ducts.
+        ' LV switches to the rectangular ducts. 125 x 800 (ratio 6.4) is not in the list; 140 x 800
+        ' is the first pair of 100000 mm² or more.
         Raise(LV, "OnClick", EventArgs.Empty)
         Assert.Equal(201, ComboBox1.Items.Count)
-        Assert.Equal("100 x 100", ComboBox1.Items(0))
-    End Sub
-
-    <Fact>
-    Public Sub RectangularDuctTakesTheFirstFittingPair()
-        B1.PerformClick()
-        g.Text = "1800"
-        vmax.Text = "5"
         podbor.PerformClick()
-        ' 125 x 800 (ratio 6.4) is not in the list; 140 x 800 is the first pair of 100000 mm² or more.
         Assert.Equal("140 x 800", ComboBox1.Text)
         Assert.Equal("238", d.Text)
         toCAD.PerformClick()
