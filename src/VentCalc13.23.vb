@@ -106,7 +106,6 @@ Partial Public Class VentCalc13
                 k = AscW(keypes.KeyChar)
                 Select Case k
                     Case 48 To 57
-                        If tbo.Text.IndexOf("-"c) >= 0 Then tbo.Text = tbo.Text.Remove(tbo.Text.IndexOf("-"c), 1)
                     ' Backspace (8) and Enter (13) pass in every mode, so the field stays
                     ' editable.
                     Case 8, 13
@@ -114,7 +113,7 @@ Partial Public Class VentCalc13
                         If tbo.Text.IndexOf(","c) > -1 Then keypes.Handled = True
                     ' The minus key is never inserted as typed. It toggles a single minus instead,
                     ' so the field holds at most one, and a minus added this way always sits at
-                    ' the start.
+                    ' the start. The caret goes to the end, so the digits typed next follow it.
                     Case 45
                         keypes.Handled = True
                         If tbo.Text.IndexOf("-"c) > -1 Then
@@ -122,6 +121,7 @@ Partial Public Class VentCalc13
                         Else
                             tbo.Text = "-" & tbo.Text
                         End If
+                        tbo.SelectionStart = tbo.Text.Length
                     Case Else
                         keypes.Handled = True
                 End Select

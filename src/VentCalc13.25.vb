@@ -479,6 +479,8 @@ Partial Public Class VentCalc13
             End If
             Return
         End If
+        ' The new report replaces what an earlier check wrote.
+        OUTTEXT8.Clear()
 
         ' The height check runs only after start_VE has set find_tips.
         If find_tips = 1 Then ' Идет поиск типов разветвлений

@@ -41,6 +41,20 @@ Public Class DuctTests
     End Sub
 
     <Fact>
+    Public Sub RoughnessCorrectionFollowsTheChart()
+        B0.PerformClick()
+        ' Flow, duct, roughness: 0,32 m/s reads chart columns 1 and 2, 2,03 m/s columns 3 and 4,
+        ' 8,12 m/s columns 2 and 3.
+        For Each row In {({"900", "   Ø 1000", "1,2"}, "1,07"), ({"1800", "   Ø 560", "5"}, "1,72"), ({"1800", "   Ø 280", "3"}, "1,89")}
+            g.Text = row.Item1(0)
+            ComboBox1.SelectedIndex = ComboBox1.Items.IndexOf(row.Item1(1))
+            ComboBox2.Text = row.Item1(2)
+            raschet.PerformClick()
+            Assert.Equal(row.Item2, sh.Text)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub ConfuserNeedsTheLargerSectionFirst()
         B2.PerformClick()
         g_dk.Text = "1800"
@@ -95,6 +109,13 @@ Public Class DuctTests
         pryam_drkl.Checked = True
         Assert.Equal(5, ComboBox7.Items.Count)
         Assert.Equal("100 x 100", ComboBox8.Items(0))
+        podbor_drkl.PerformClick()
+        For Each row In {(3, "23", "1,06"), (4, "23", "1,06"), (5, "32", "2,06")}
+            ComboBox7.SelectedItem = row.Item1
+            data_drkl.Text = row.Item2
+            raschet_drkl.PerformClick()
+            Assert.Equal(row.Item3, kms_drkl.Text)
+        Next
     End Sub
 
     <Fact>

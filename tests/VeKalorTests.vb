@@ -20,6 +20,15 @@ Public Class VeKalorTests
         RASVE.PerformClick()
         Assert.EndsWith("Проверьте внутреннюю температуру!", Label5_VE.Text)
         Assert.Equal("", syst.Text)
+
+        ' The minus key puts the sign in front, and the digit typed next keeps it.
+        t_n.Text = "2"
+        Raise(t_n, "OnKeyPress", New KeyPressEventArgs("-"c))
+        Assert.Equal(2, t_n.SelectionStart)
+        Dim digit As New KeyPressEventArgs("5"c)
+        Raise(t_n, "OnKeyPress", digit)
+        Assert.False(digit.Handled)
+        Assert.Equal("-2", t_n.Text)
     End Sub
 
     <Fact>
