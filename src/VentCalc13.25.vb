@@ -508,7 +508,6 @@ Partial Public Class VentCalc13
             ' This is only a warning. The report below is still appended and the buttons can still
             ' be enabled.
             If Not ((otvets(0) = otvets(1)) And (otvets(0) = otvets(2)) And (otvets(0) = otvets(3))) Then
-                OUTTEXT8.Clear()
                 OUTTEXT8.AppendText("*** Предупреждение ***" & vbNewLine)
                 OUTTEXT8.AppendText("Высота всех участков должна быть одинаковой!" & vbNewLine)
             End If
