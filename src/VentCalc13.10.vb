@@ -460,7 +460,7 @@ Partial Public Class VentCalc13
         Me.GroupBox3.Location = New System.Drawing.Point(212, 4)
         Me.GroupBox3.Name = "GroupBox3"
         Me.GroupBox3.Size = New System.Drawing.Size(204, 196)
-        Me.GroupBox3.TabIndex = maxmax_v
+        Me.GroupBox3.TabIndex = 15
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "Воздуховод"
         Me.ComboBox1.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(192, Byte))

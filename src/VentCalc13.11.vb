@@ -597,7 +597,7 @@ Partial Public Class VentCalc13
 		Me.X_s_D.Name = "X_s_D"
 		Me.X_s_D.ReadOnly = True
 		Me.X_s_D.Size = New System.Drawing.Size(58, 21)
-		Me.X_s_D.TabIndex = maxmax_v
+		Me.X_s_D.TabIndex = 15
 		Me.X_s_D.TabStop = False
 		Me.X_s_D.Text = ""
 		Me.X_s_D.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -674,7 +674,7 @@ Partial Public Class VentCalc13
 		Me.X_s_A.Name = "X_s_A"
 		Me.X_s_A.ReadOnly = True
 		Me.X_s_A.Size = New System.Drawing.Size(58, 21)
-		Me.X_s_A.TabIndex = maxmax_v
+		Me.X_s_A.TabIndex = 15
 		Me.X_s_A.TabStop = False
 		Me.X_s_A.Text = ""
 		Me.X_s_A.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -714,7 +714,7 @@ Partial Public Class VentCalc13
 		Me.X_v_B.Name = "X_v_B"
 		Me.X_v_B.ReadOnly = True
 		Me.X_v_B.Size = New System.Drawing.Size(56, 21)
-		Me.X_v_B.TabIndex = maxmax_v
+		Me.X_v_B.TabIndex = 15
 		Me.X_v_B.TabStop = False
 		Me.X_v_B.Text = ""
 		Me.X_v_B.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -753,7 +753,7 @@ Partial Public Class VentCalc13
 		Me.X_din_A.Name = "X_din_A"
 		Me.X_din_A.ReadOnly = True
 		Me.X_din_A.Size = New System.Drawing.Size(60, 21)
-		Me.X_din_A.TabIndex = maxmax_v
+		Me.X_din_A.TabIndex = 15
 		Me.X_din_A.TabStop = False
 		Me.X_din_A.Text = ""
 		Me.X_din_A.TextAlign = System.Windows.Forms.HorizontalAlignment.Right

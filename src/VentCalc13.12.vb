@@ -14,7 +14,7 @@ Partial Public Class VentCalc13
         'X_din_C
         '
         Me.X_din_C.Size = New System.Drawing.Size(60, 21)
-        Me.X_din_C.TabIndex = Me.maxmax_v
+        Me.X_din_C.TabIndex = 15
         Me.X_din_C.TabStop = False
         Me.X_din_C.Text = ""
         Me.X_din_C.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -29,7 +29,7 @@ Partial Public Class VentCalc13
         Me.X_din_D.Name = "X_din_D"
         Me.X_din_D.ReadOnly = True
         Me.X_din_D.Size = New System.Drawing.Size(60, 21)
-        Me.X_din_D.TabIndex = Me.maxmax_v
+        Me.X_din_D.TabIndex = 15
         Me.X_din_D.TabStop = False
         Me.X_din_D.Text = ""
         Me.X_din_D.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -44,7 +44,7 @@ Partial Public Class VentCalc13
         Me.X_s_C.Name = "X_s_C"
         Me.X_s_C.ReadOnly = True
         Me.X_s_C.Size = New System.Drawing.Size(58, 21)
-        Me.X_s_C.TabIndex = Me.maxmax_v
+        Me.X_s_C.TabIndex = 15
         Me.X_s_C.TabStop = False
         Me.X_s_C.Text = ""
         Me.X_s_C.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -59,7 +59,7 @@ Partial Public Class VentCalc13
         Me.X_din_B.Name = "X_din_B"
         Me.X_din_B.ReadOnly = True
         Me.X_din_B.Size = New System.Drawing.Size(60, 21)
-        Me.X_din_B.TabIndex = Me.maxmax_v
+        Me.X_din_B.TabIndex = 15
         Me.X_din_B.TabStop = False
         Me.X_din_B.Text = ""
         Me.X_din_B.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -126,7 +126,7 @@ Partial Public Class VentCalc13
         Me.X_v_A.Name = "X_v_A"
         Me.X_v_A.ReadOnly = True
         Me.X_v_A.Size = New System.Drawing.Size(56, 21)
-        Me.X_v_A.TabIndex = Me.maxmax_v
+        Me.X_v_A.TabIndex = 15
         Me.X_v_A.TabStop = False
         Me.X_v_A.Text = ""
         Me.X_v_A.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -141,7 +141,7 @@ Partial Public Class VentCalc13
         Me.X_s_B.Name = "X_s_B"
         Me.X_s_B.ReadOnly = True
         Me.X_s_B.Size = New System.Drawing.Size(58, 21)
-        Me.X_s_B.TabIndex = Me.maxmax_v
+        Me.X_s_B.TabIndex = 15
         Me.X_s_B.TabStop = False
         Me.X_s_B.Text = ""
         Me.X_s_B.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -156,7 +156,7 @@ Partial Public Class VentCalc13
         Me.X_v_D.Name = "X_v_D"
         Me.X_v_D.ReadOnly = True
         Me.X_v_D.Size = New System.Drawing.Size(56, 21)
-        Me.X_v_D.TabIndex = Me.maxmax_v
+        Me.X_v_D.TabIndex = 15
         Me.X_v_D.TabStop = False
         Me.X_v_D.Text = ""
         Me.X_v_D.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -171,7 +171,7 @@ Partial Public Class VentCalc13
         Me.X_v_C.Name = "X_v_C"
         Me.X_v_C.ReadOnly = True
         Me.X_v_C.Size = New System.Drawing.Size(56, 21)
-        Me.X_v_C.TabIndex = Me.maxmax_v
+        Me.X_v_C.TabIndex = 15
         Me.X_v_C.TabStop = False
         Me.X_v_C.Text = ""
         Me.X_v_C.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -281,7 +281,7 @@ Partial Public Class VentCalc13
         Me.X_kms_N_AB.Name = "X_kms_N_AB"
         Me.X_kms_N_AB.ReadOnly = True
         Me.X_kms_N_AB.Size = New System.Drawing.Size(48, 21)
-        Me.X_kms_N_AB.TabIndex = Me.maxmax_v
+        Me.X_kms_N_AB.TabIndex = 15
         Me.X_kms_N_AB.TabStop = False
         Me.X_kms_N_AB.Text = ""
         Me.X_kms_N_AB.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -296,7 +296,7 @@ Partial Public Class VentCalc13
         Me.X_kms_N_AC.Name = "X_kms_N_AC"
         Me.X_kms_N_AC.ReadOnly = True
         Me.X_kms_N_AC.Size = New System.Drawing.Size(48, 21)
-        Me.X_kms_N_AC.TabIndex = Me.maxmax_v
+        Me.X_kms_N_AC.TabIndex = 15
         Me.X_kms_N_AC.TabStop = False
         Me.X_kms_N_AC.Text = ""
         Me.X_kms_N_AC.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -311,7 +311,7 @@ Partial Public Class VentCalc13
         Me.X_kms_N_AD.Name = "X_kms_N_AD"
         Me.X_kms_N_AD.ReadOnly = True
         Me.X_kms_N_AD.Size = New System.Drawing.Size(48, 21)
-        Me.X_kms_N_AD.TabIndex = Me.maxmax_v
+        Me.X_kms_N_AD.TabIndex = 15
         Me.X_kms_N_AD.TabStop = False
         Me.X_kms_N_AD.Text = ""
         Me.X_kms_N_AD.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -362,7 +362,7 @@ Partial Public Class VentCalc13
         Me.X_mes_N_AC.Name = "X_mes_N_AC"
         Me.X_mes_N_AC.ReadOnly = True
         Me.X_mes_N_AC.Size = New System.Drawing.Size(48, 21)
-        Me.X_mes_N_AC.TabIndex = Me.maxmax_v
+        Me.X_mes_N_AC.TabIndex = 15
         Me.X_mes_N_AC.TabStop = False
         Me.X_mes_N_AC.Text = ""
         Me.X_mes_N_AC.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -377,7 +377,7 @@ Partial Public Class VentCalc13
         Me.X_mes_N_AD.Name = "X_mes_N_AD"
         Me.X_mes_N_AD.ReadOnly = True
         Me.X_mes_N_AD.Size = New System.Drawing.Size(48, 21)
-        Me.X_mes_N_AD.TabIndex = Me.maxmax_v
+        Me.X_mes_N_AD.TabIndex = 15
         Me.X_mes_N_AD.TabStop = False
         Me.X_mes_N_AD.Text = ""
         Me.X_mes_N_AD.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -392,7 +392,7 @@ Partial Public Class VentCalc13
         Me.X_mes_N_AB.Name = "X_mes_N_AB"
         Me.X_mes_N_AB.ReadOnly = True
         Me.X_mes_N_AB.Size = New System.Drawing.Size(48, 21)
-        Me.X_mes_N_AB.TabIndex = Me.maxmax_v
+        Me.X_mes_N_AB.TabIndex = 15
         Me.X_mes_N_AB.TabStop = False
         Me.X_mes_N_AB.Text = ""
         Me.X_mes_N_AB.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -407,7 +407,7 @@ Partial Public Class VentCalc13
         Me.X_kms_V_AC.Name = "X_kms_V_AC"
         Me.X_kms_V_AC.ReadOnly = True
         Me.X_kms_V_AC.Size = New System.Drawing.Size(48, 21)
-        Me.X_kms_V_AC.TabIndex = Me.maxmax_v
+        Me.X_kms_V_AC.TabIndex = 15
         Me.X_kms_V_AC.TabStop = False
         Me.X_kms_V_AC.Text = ""
         Me.X_kms_V_AC.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -422,7 +422,7 @@ Partial Public Class VentCalc13
         Me.X_mes_V_AB.Name = "X_mes_V_AB"
         Me.X_mes_V_AB.ReadOnly = True
         Me.X_mes_V_AB.Size = New System.Drawing.Size(48, 21)
-        Me.X_mes_V_AB.TabIndex = Me.maxmax_v
+        Me.X_mes_V_AB.TabIndex = 15
         Me.X_mes_V_AB.TabStop = False
         Me.X_mes_V_AB.Text = ""
         Me.X_mes_V_AB.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -437,7 +437,7 @@ Partial Public Class VentCalc13
         Me.X_mes_V_AD.Name = "X_mes_V_AD"
         Me.X_mes_V_AD.ReadOnly = True
         Me.X_mes_V_AD.Size = New System.Drawing.Size(48, 21)
-        Me.X_mes_V_AD.TabIndex = Me.maxmax_v
+        Me.X_mes_V_AD.TabIndex = 15
         Me.X_mes_V_AD.TabStop = False
         Me.X_mes_V_AD.Text = ""
         Me.X_mes_V_AD.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -452,7 +452,7 @@ Partial Public Class VentCalc13
         Me.X_mes_V_AC.Name = "X_mes_V_AC"
         Me.X_mes_V_AC.ReadOnly = True
         Me.X_mes_V_AC.Size = New System.Drawing.Size(48, 21)
-        Me.X_mes_V_AC.TabIndex = Me.maxmax_v
+        Me.X_mes_V_AC.TabIndex = 15
         Me.X_mes_V_AC.TabStop = False
         Me.X_mes_V_AC.Text = ""
         Me.X_mes_V_AC.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -467,7 +467,7 @@ Partial Public Class VentCalc13
         Me.X_kms_V_AD.Name = "X_kms_V_AD"
         Me.X_kms_V_AD.ReadOnly = True
         Me.X_kms_V_AD.Size = New System.Drawing.Size(48, 21)
-        Me.X_kms_V_AD.TabIndex = Me.maxmax_v
+        Me.X_kms_V_AD.TabIndex = 15
         Me.X_kms_V_AD.TabStop = False
         Me.X_kms_V_AD.Text = ""
         Me.X_kms_V_AD.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -482,7 +482,7 @@ Partial Public Class VentCalc13
         Me.X_kms_V_AB.Name = "X_kms_V_AB"
         Me.X_kms_V_AB.ReadOnly = True
         Me.X_kms_V_AB.Size = New System.Drawing.Size(48, 21)
-        Me.X_kms_V_AB.TabIndex = Me.maxmax_v
+        Me.X_kms_V_AB.TabIndex = 15
         Me.X_kms_V_AB.TabStop = False
         Me.X_kms_V_AB.Text = ""
         Me.X_kms_V_AB.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -556,7 +556,7 @@ Partial Public Class VentCalc13
         Me.X_ras_V_AD.Location = New System.Drawing.Point(334, 280)
         Me.X_ras_V_AD.Name = "X_ras_V_AD"
         Me.X_ras_V_AD.Size = New System.Drawing.Size(94, 20)
-        Me.X_ras_V_AD.TabIndex = Me.maxmax_v
+        Me.X_ras_V_AD.TabIndex = 15
         Me.X_ras_V_AD.Text = "Ответвл D => A"
         '
         'X_ras_V_AB

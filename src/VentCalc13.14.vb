@@ -491,7 +491,7 @@ Partial Public Class VentCalc13
         Me.z_a.Location = New System.Drawing.Point(198, 72)
         Me.z_a.MaxLength = 4
         Me.z_a.Name = "z_a"
-        Me.z_a.Size = New System.Drawing.Size(24, maxmax_v)
+        Me.z_a.Size = New System.Drawing.Size(24, 15)
         Me.z_a.TabIndex = 50
         Me.z_a.Text = "1"
         '
@@ -504,7 +504,7 @@ Partial Public Class VentCalc13
         Me.H_v.Location = New System.Drawing.Point(38, 140)
         Me.H_v.MaxLength = 4
         Me.H_v.Name = "H_v"
-        Me.H_v.Size = New System.Drawing.Size(36, maxmax_v)
+        Me.H_v.Size = New System.Drawing.Size(36, 15)
         Me.H_v.TabIndex = 51
         Me.H_v.Text = "5"
         '
@@ -517,7 +517,7 @@ Partial Public Class VentCalc13
         Me.z_v.Location = New System.Drawing.Point(38, 158)
         Me.z_v.MaxLength = 4
         Me.z_v.Name = "z_v"
-        Me.z_v.Size = New System.Drawing.Size(26, maxmax_v)
+        Me.z_v.Size = New System.Drawing.Size(26, 15)
         Me.z_v.TabIndex = 49
         Me.z_v.Text = "0"
         '
@@ -530,7 +530,7 @@ Partial Public Class VentCalc13
         Me.z_o.Location = New System.Drawing.Point(68, 258)
         Me.z_o.MaxLength = 4
         Me.z_o.Name = "z_o"
-        Me.z_o.Size = New System.Drawing.Size(24, maxmax_v)
+        Me.z_o.Size = New System.Drawing.Size(24, 15)
         Me.z_o.TabIndex = 42
         Me.z_o.Text = "1,1"
         '
@@ -543,7 +543,7 @@ Partial Public Class VentCalc13
         Me.L_g.Location = New System.Drawing.Point(188, 314)
         Me.L_g.MaxLength = 4
         Me.L_g.Name = "L_g"
-        Me.L_g.Size = New System.Drawing.Size(32, maxmax_v)
+        Me.L_g.Size = New System.Drawing.Size(32, 15)
         Me.L_g.TabIndex = 43
         Me.L_g.Text = "0,2"
         '
@@ -556,7 +556,7 @@ Partial Public Class VentCalc13
         Me.z_g.Location = New System.Drawing.Point(188, 332)
         Me.z_g.MaxLength = 4
         Me.z_g.Name = "z_g"
-        Me.z_g.Size = New System.Drawing.Size(24, maxmax_v)
+        Me.z_g.Size = New System.Drawing.Size(24, 15)
         Me.z_g.TabIndex = 41
         Me.z_g.Text = "0"
         '
@@ -569,7 +569,7 @@ Partial Public Class VentCalc13
         Me.k_g.Location = New System.Drawing.Point(40, 332)
         Me.k_g.MaxLength = 4
         Me.k_g.Name = "k_g"
-        Me.k_g.Size = New System.Drawing.Size(24, maxmax_v)
+        Me.k_g.Size = New System.Drawing.Size(24, 15)
         Me.k_g.TabIndex = 39
         Me.k_g.Text = "0,1"
         '
@@ -582,7 +582,7 @@ Partial Public Class VentCalc13
         Me.z_r.Location = New System.Drawing.Point(270, 296)
         Me.z_r.MaxLength = 4
         Me.z_r.Name = "z_r"
-        Me.z_r.Size = New System.Drawing.Size(20, maxmax_v)
+        Me.z_r.Size = New System.Drawing.Size(20, 15)
         Me.z_r.TabIndex = 40
         Me.z_r.Text = "2,1"
         '
@@ -608,7 +608,7 @@ Partial Public Class VentCalc13
         Me.t_v.Location = New System.Drawing.Point(322, 120)
         Me.t_v.MaxLength = 4
         Me.t_v.Name = "t_v"
-        Me.t_v.Size = New System.Drawing.Size(24, maxmax_v)
+        Me.t_v.Size = New System.Drawing.Size(24, 15)
         Me.t_v.TabIndex = 48
         Me.t_v.Text = "20"
         '
@@ -662,7 +662,7 @@ Partial Public Class VentCalc13
         Me.t_n.Location = New System.Drawing.Point(324, 70)
         Me.t_n.MaxLength = 4
         Me.t_n.Name = "t_n"
-        Me.t_n.Size = New System.Drawing.Size(20, maxmax_v)
+        Me.t_n.Size = New System.Drawing.Size(20, 15)
         Me.t_n.TabIndex = 46
         Me.t_n.Text = "5"
         '

@@ -307,7 +307,7 @@ Partial Public Class VentCalc13
         Me.data_drkl.MaxLength = 3
         Me.data_drkl.Name = "data_drkl"
         Me.data_drkl.Size = New System.Drawing.Size(44, 21)
-        Me.data_drkl.TabIndex = Me.maxmax_v
+        Me.data_drkl.TabIndex = 15
         Me.data_drkl.Text = ""
         Me.data_drkl.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '

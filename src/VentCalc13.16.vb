@@ -219,7 +219,7 @@ Partial Public Class VentCalc13
         Me.data_drd.MaxLength = 4
         Me.data_drd.Name = "data_drd"
         Me.data_drd.Size = New System.Drawing.Size(44, 21)
-        Me.data_drd.TabIndex = maxmax_v
+        Me.data_drd.TabIndex = 15
         Me.data_drd.Text = ""
         Me.data_drd.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '

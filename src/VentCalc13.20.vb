@@ -555,7 +555,7 @@ Partial Public Class VentCalc13
     End Sub
 
     Private Sub B15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B15.Click
-        vibor_formul(maxmax_v)
+        vibor_formul(15)
     End Sub
 
     Private Sub B16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B16.Click

@@ -104,7 +104,7 @@ Partial Public Class VentCalc13
         Me.s_po.Name = "s_po"
         Me.s_po.ReadOnly = True
         Me.s_po.Size = New System.Drawing.Size(56, 21)
-        Me.s_po.TabIndex = maxmax_v
+        Me.s_po.TabIndex = 15
         Me.s_po.TabStop = False
         Me.s_po.Text = ""
         Me.s_po.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -537,7 +537,7 @@ Partial Public Class VentCalc13
         Me.kms_ko90.ForeColor = System.Drawing.Color.Navy
         Me.kms_ko90.Location = New System.Drawing.Point(80, 48)
         Me.kms_ko90.Name = "kms_ko90"
-        Me.kms_ko90.Size = New System.Drawing.Size(52, maxmax_v)
+        Me.kms_ko90.Size = New System.Drawing.Size(52, 15)
         Me.kms_ko90.TabIndex = 6
         Me.kms_ko90.Text = "0,35"
         Me.kms_ko90.TextAlign = System.Windows.Forms.HorizontalAlignment.Center

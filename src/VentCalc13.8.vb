@@ -92,7 +92,7 @@ Partial Public Class VentCalc13
         Me.s_ko.Name = "s_ko"
         Me.s_ko.ReadOnly = True
         Me.s_ko.Size = New System.Drawing.Size(56, 21)
-        Me.s_ko.TabIndex = maxmax_v
+        Me.s_ko.TabIndex = 15
         Me.s_ko.TabStop = False
         Me.s_ko.Text = ""
         Me.s_ko.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -414,7 +414,7 @@ Partial Public Class VentCalc13
         Me.kms_ko45.ForeColor = System.Drawing.Color.Navy
         Me.kms_ko45.Location = New System.Drawing.Point(80, 48)
         Me.kms_ko45.Name = "kms_ko45"
-        Me.kms_ko45.Size = New System.Drawing.Size(52, maxmax_v)
+        Me.kms_ko45.Size = New System.Drawing.Size(52, 15)
         Me.kms_ko45.TabIndex = 6
         Me.kms_ko45.Text = "0,23"
         Me.kms_ko45.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -761,7 +761,7 @@ Partial Public Class VentCalc13
         'B15
         '
         Me.B15.BackColor = System.Drawing.Color.FromArgb(CType(CType(231, Byte), Integer), CType(CType(223, Byte), Integer), CType(CType(213, Byte), Integer))
-        Me.B15.ImageIndex = maxmax_v
+        Me.B15.ImageIndex = 15
         Me.B15.ImageList = Me.ImageList1
         Me.B15.Location = New System.Drawing.Point(84, 80)
         Me.B15.Name = "B15"

@@ -286,7 +286,7 @@ Partial Public Class VentCalc13
         Me.s_dk_a.Name = "s_dk_a"
         Me.s_dk_a.ReadOnly = True
         Me.s_dk_a.Size = New System.Drawing.Size(56, 21)
-        Me.s_dk_a.TabIndex = maxmax_v
+        Me.s_dk_a.TabIndex = 15
         Me.s_dk_a.TabStop = False
         Me.s_dk_a.Text = ""
         Me.s_dk_a.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -557,7 +557,7 @@ Partial Public Class VentCalc13
         Me.s_dk_b.Name = "s_dk_b"
         Me.s_dk_b.ReadOnly = True
         Me.s_dk_b.Size = New System.Drawing.Size(56, 21)
-        Me.s_dk_b.TabIndex = maxmax_v
+        Me.s_dk_b.TabIndex = 15
         Me.s_dk_b.TabStop = False
         Me.s_dk_b.Text = ""
         Me.s_dk_b.TextAlign = System.Windows.Forms.HorizontalAlignment.Right

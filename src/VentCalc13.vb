@@ -29,10 +29,7 @@ Partial Public Class VentCalc13
     'для расчёта отверстий
     Dim iopp1(0) As Short ' - индекс вида отверстия
     Dim iopp2(0) As Short  'индекс специальной таблицы расчёта круглого вент.отв.
-    ''' <summary>
-    ''' Copies maxmax_v once at construction and does not follow later changes to it.
-    ''' </summary>
-    Dim vv_delitel As Double = maxmax_v
+    Dim vv_delitel As Double = 15
     'для расчёта цепей
     Dim find_tips As Integer = 2
     Dim find_sidea As Integer = 0
