@@ -595,25 +595,25 @@ Partial Public Class VentCalc13
         ' An ind outside 1–10 returns 0.
         Select Case ind
             Case 1
-                res = CDbl(for_1(s_p, s_o, s_u, g_o, g_u))
+                res = for_1(s_p, s_o, s_u, g_o, g_u)
             Case 2
-                res = CDbl(for_2(s_p, s_o, s_u, g_o, g_u))
+                res = for_2(s_p, s_o, s_u, g_o, g_u)
             Case 3
-                res = CDbl(for_3(s_p, s_o, s_u, g_o, g_u))
+                res = for_3(s_p, s_o, s_u, g_o, g_u)
             Case 4
-                res = CDbl(for_4(s_p, s_o, s_u, g_o, g_u))
+                res = for_4(s_p, s_o, s_u, g_o, g_u)
             Case 5
-                res = CDbl(for_5(s_p, s_o, s_u, g_o, g_u))
+                res = for_5(s_p, s_o, s_u, g_o, g_u)
             Case 6
-                res = CDbl(for_6(s_p, s_o, s_u, g_o, g_u))
+                res = for_6(s_p, s_o, s_u, g_o, g_u)
             Case 7
-                res = CDbl(for_7(s_p, s_o, s_u, g_o, g_u))
+                res = for_7(s_p, s_o, s_u, g_o, g_u)
             Case 8
-                res = CDbl(for_8(s_p, s_o, s_u, g_o, g_u))
+                res = for_8(s_p, s_o, s_u, g_o, g_u)
             Case 9
-                res = CDbl(for_9(s_p, s_o, s_u, g_o, g_u))
+                res = for_9(s_p, s_o, s_u, g_o, g_u)
             Case 10
-                res = CDbl(for_10(s_p, s_o, s_u, g_o, g_u))
+                res = for_10(s_p, s_o, s_u, g_o, g_u)
         End Select
         Return res
     End Function

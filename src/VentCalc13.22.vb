@@ -15,24 +15,24 @@ Partial Public Class VentCalc13
         Dim h, i As [Decimal]
         Dim ind As Int16
 
-        If Convert.ToDouble(sheroh) <= 0.1 Then
+        If sheroh <= 0.1 Then
             'Значение коэффициента диффузоров при sheroh<=0.1
             Return 1
-        ElseIf Convert.ToDouble(sheroh) >= 0.1 And sheroh < 1 Then
+        ElseIf sheroh >= 0.1 And sheroh < 1 Then
             'Интервал значений от 0.1 до 1
             c = 1
             e = 1
             h = 0.1
             i = 1
 
-        ElseIf sheroh >= 1 And Convert.ToDouble(sheroh) < 1.5 Then
+        ElseIf sheroh >= 1 And sheroh < 1.5 Then
             'Интервал значений от 1 до 1.5
             c = 1
             e = 2
             h = 1
             i = 1.5
 
-        ElseIf Convert.ToDouble(sheroh) >= 1.5 And sheroh < 4 Then
+        ElseIf sheroh >= 1.5 And sheroh < 4 Then
             'Интервал значений от 1.5 до 4
             c = 2
             e = 3
@@ -55,7 +55,7 @@ Partial Public Class VentCalc13
                 ' Rows 0 to 59 of tbn must exist with column 0 ascending. The scan takes the
                 ' highest row, from 58 down, whose speed does not exceed skor, so b is at most 59.
                 For ind = 58 To 0 Step -1
-                    If Convert.ToDouble(skor) >= tbn(ind, 0) Then 'проверяется массив tbn на строку в которой Vn<= искомой скорости  
+                    If skor >= tbn(ind, 0) Then 'проверяется массив tbn на строку в которой Vn<= искомой скорости  
                         a = ind
                         b = a + 1
                         Exit For
@@ -131,22 +131,16 @@ Partial Public Class VentCalc13
     End Function
 
     Private Sub podbor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles podbor.Click
-        Dim k As Byte
-        k = 1
-        press(k)
+        press(1)
     End Sub
 
     Private Sub raschet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles raschet.Click
         ' An empty ComboBox1 makes this run press(1), exactly as podbor does. A filled one runs
         ' press(2).
         If ComboBox1.Text = "" Then
-            Dim k As Byte
-            k = 1
-            press(k)
+            press(1)
         Else
-            Dim k As Byte
-            k = 2
-            press(k)
+            press(2)
         End If
     End Sub
 
@@ -402,7 +396,7 @@ Partial Public Class VentCalc13
 
     Private Sub start_BHR_PO()
         Dim ind_vozd As Int16
-        ind_vozd = Convert.ToInt16(get_indexofvoz(2)) 'получение индекса по имени из массива воздуховодов
+        ind_vozd = get_indexofvoz(2) 'получение индекса по имени из массива воздуховодов
         B_PO90.BeginUpdate()
         B_PO90.Items.Clear()
         B_PO45.Items.Clear()
@@ -423,7 +417,7 @@ Partial Public Class VentCalc13
 
     Private Sub rasch_BHR_PO90()
         Dim ind_vozd As Int16
-        ind_vozd = Convert.ToInt16(get_indexofvoz(2)) 'получение индекса по имени из массива воздуховодов для подключаемого желоба
+        ind_vozd = get_indexofvoz(2) 'получение индекса по имени из массива воздуховодов для подключаемого желоба
         Select Case B_PO90.SelectedItem
             ' H takes whichever side B did not. If both sides are equal, the first case matches
             ' and H equals B.
@@ -442,7 +436,7 @@ Partial Public Class VentCalc13
 
     Private Sub rasch_BHR_PO45()
         Dim ind_vozd As Int16
-        ind_vozd = Convert.ToInt16(get_indexofvoz(2)) 'получение индекса по имени из массива воздуховодов для подключаемого желоба
+        ind_vozd = get_indexofvoz(2) 'получение индекса по имени из массива воздуховодов для подключаемого желоба
         Select Case B_PO45.SelectedItem
             Case Tips_DT.Rows(Vozd_DT.Rows(ind_vozd).Item("a")).Item("Тип")
                 H_PO45.Text = Tips_DT.Rows(Vozd_DT.Rows(ind_vozd).Item("b")).Item("Тип")

@@ -601,7 +601,7 @@ Partial Public Class VentCalc13
             If zdiam_drd.Checked = True Then
 
                 Dim tip As Short = Tips_DT.Rows((Vozd_DT.Rows(iocb(ComboBox10.SelectedIndex))("a")))("Тип")
-                Dim st As Short = CInt(data_drd.Text)
+                Dim st As Short = data_drd.Text
                 ' The cap at tip is applied before the floor of 50, so a tip below 50 still gives
                 ' 50.
                 If st > tip Then st = tip
