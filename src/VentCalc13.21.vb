@@ -291,7 +291,7 @@ Partial Public Class VentCalc13
     'Mode = 2 - происходит поиск Воздуховода по Типу с учетом размерного ряда
     Private Function get_indexofvoz(ByVal mode As Byte) As Decimal
         Dim vvv As Decimal
-        Dim ipercent As Short, imax As Short
+        Dim kk As Short, imax As Short
 
         'Вернем общий индекс по найденным расчетам
         vvv = -1
@@ -304,10 +304,10 @@ Partial Public Class VentCalc13
 
                 Select Case find_tips
                     Case 0
-                        ipercent = 0
+                        kk = 0
                         imax = Tips_DT.Rows.Count - 1
 
-                        For i As Short = ipercent To imax
+                        For i As Short = kk To imax
                             ' The first row whose section is at least the required one is taken,
                             ' so this is the smallest fitting duct only while poisk_s ascends
                             ' within the range.
@@ -317,10 +317,10 @@ Partial Public Class VentCalc13
                             End If
                         Next i
                     Case 1
-                        ipercent = Tips_DT.Rows.Count
+                        kk = Tips_DT.Rows.Count
                         imax = Vozd_DT.Rows.Count - 1
 
-                        For i As Short = ipercent To imax
+                        For i As Short = kk To imax
                             If poisk_s(i) >= i_raschsech Then
                                 ' A nonzero find_sidea also requires poisk_d or poisk_db to equal
                                 ' it; 0 turns this filter off.
@@ -341,10 +341,10 @@ Partial Public Class VentCalc13
                             End If
                         Next i
                     Case 2
-                        ipercent = 0
+                        kk = 0
                         imax = Vozd_DT.Rows.Count - 1
 
-                        For i As Short = ipercent To imax
+                        For i As Short = kk To imax
                             If poisk_s(i) >= i_raschsech Then
                                 vvv = i
                                 Exit For

@@ -282,20 +282,20 @@ Partial Public Class VentCalc13
     ''' AC read branch C's area and flow, and AD reads D's. The straight area is always s_B.
     ''' </summary>
     Private Sub X_ras_N_AB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X_ras_N_AB.Click
-        Dim _f As Long
-        Dim _fnach, i, Fosv, Gnach As Long
-        Dim e_f As Double
+        Dim s_prohod As Long
+        Dim s_otvet, G_otvet, s_ishodnoe, G_ishodnoe As Long
+        Dim kms As Double
 
         ' CLng rounds fractional text to a whole number, so uni_for always receives integer areas
         ' and flows.
-        _f = CLng(X_s_B.Text)
-        _fnach = CLng(X_s_C.Text)
-        Fosv = CLng(X_s_A.Text)
-        i = CLng(X_G_C.Text)
-        Gnach = CLng(X_G_A.Text)
+        s_prohod = CLng(X_s_B.Text)
+        s_otvet = CLng(X_s_C.Text)
+        s_ishodnoe = CLng(X_s_A.Text)
+        G_otvet = CLng(X_G_C.Text)
+        G_ishodnoe = CLng(X_G_A.Text)
 
-        e_f = uni_for(f_na_pr, _f, _fnach, Fosv, i, Gnach)
-        X_kms_N_AB.Text = e_f
+        kms = uni_for(f_na_pr, s_prohod, s_otvet, s_ishodnoe, G_otvet, G_ishodnoe)
+        X_kms_N_AB.Text = kms
 
         ' Loss is the coefficient times the leg's dynamic pressure, rounded to 0.1. For example,
         ' 0.35 × 48.2 = 16.87, shown as 16.9.
@@ -303,88 +303,88 @@ Partial Public Class VentCalc13
     End Sub
 
     Private Sub X_ras_N_AC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X_ras_N_AC.Click
-        Dim _f As Long
-        Dim _fnach, i, Fosv, Gnach As Long
-        Dim e_f As Double
+        Dim s_prohod As Long
+        Dim s_otvet, G_otvet, s_ishodnoe, G_ishodnoe As Long
+        Dim kms As Double
 
-        _f = CLng(X_s_B.Text)
-        _fnach = CLng(X_s_C.Text)
-        Fosv = CLng(X_s_A.Text)
-        i = CLng(X_G_C.Text)
-        Gnach = CLng(X_G_A.Text)
+        s_prohod = CLng(X_s_B.Text)
+        s_otvet = CLng(X_s_C.Text)
+        s_ishodnoe = CLng(X_s_A.Text)
+        G_otvet = CLng(X_G_C.Text)
+        G_ishodnoe = CLng(X_G_A.Text)
 
-        e_f = uni_for(f_na_ot, _f, _fnach, Fosv, i, Gnach)
-        X_kms_N_AC.Text = e_f
+        kms = uni_for(f_na_ot, s_prohod, s_otvet, s_ishodnoe, G_otvet, G_ishodnoe)
+        X_kms_N_AC.Text = kms
 
         X_mes_N_AC.Text = Math.Round(CDec(CDbl(X_kms_N_AC.Text) * CDbl(X_din_C.Text)), 1)
     End Sub
 
     Private Sub X_ras_N_AD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X_ras_N_AD.Click
-        Dim _f As Long
-        Dim _fnach, i, Fosv, Gnach As Long
-        Dim e_f As Double
+        Dim s_prohod As Long
+        Dim s_otvet, G_otvet, s_ishodnoe, G_ishodnoe As Long
+        Dim kms As Double
 
-        _f = CLng(X_s_B.Text)
-        _fnach = CLng(X_s_D.Text)
-        Fosv = CLng(X_s_A.Text)
-        i = CLng(X_G_D.Text)
-        Gnach = CLng(X_G_A.Text)
+        s_prohod = CLng(X_s_B.Text)
+        s_otvet = CLng(X_s_D.Text)
+        s_ishodnoe = CLng(X_s_A.Text)
+        G_otvet = CLng(X_G_D.Text)
+        G_ishodnoe = CLng(X_G_A.Text)
 
-        e_f = uni_for(f_na_ot, _f, _fnach, Fosv, i, Gnach)
+        kms = uni_for(f_na_ot, s_prohod, s_otvet, s_ishodnoe, G_otvet, G_ishodnoe)
 
-        X_kms_N_AD.Text = e_f
+        X_kms_N_AD.Text = kms
 
         X_mes_N_AD.Text = Math.Round(CDec(CDbl(X_kms_N_AD.Text) * CDbl(X_din_D.Text)), 1)
     End Sub
 
     Private Sub X_ras_V_AB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X_ras_V_AB.Click
-        Dim _f As Long
-        Dim _fnach, i, Fosv, Gnach As Long
-        Dim e_f As Double
+        Dim s_prohod As Long
+        Dim s_otvet, G_otvet, s_ishodnoe, G_ishodnoe As Long
+        Dim kms As Double
 
-        _f = CLng(X_s_B.Text)
-        _fnach = CLng(X_s_C.Text)
-        Fosv = CLng(X_s_A.Text)
-        i = CLng(X_G_C.Text)
-        Gnach = CLng(X_G_A.Text)
+        s_prohod = CLng(X_s_B.Text)
+        s_otvet = CLng(X_s_C.Text)
+        s_ishodnoe = CLng(X_s_A.Text)
+        G_otvet = CLng(X_G_C.Text)
+        G_ishodnoe = CLng(X_G_A.Text)
 
-        e_f = uni_for(f_vs_pr, _f, _fnach, Fosv, i, Gnach)
-        X_kms_V_AB.Text = e_f
+        kms = uni_for(f_vs_pr, s_prohod, s_otvet, s_ishodnoe, G_otvet, G_ishodnoe)
+        X_kms_V_AB.Text = kms
 
         X_mes_V_AB.Text = Math.Round(CDec(CDbl(X_kms_V_AB.Text) * CDbl(X_din_B.Text)), 1)
     End Sub
 
     Private Sub X_ras_V_AC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X_ras_V_AC.Click
-        Dim _f As Long
-        Dim _fnach, i, Fosv, Gnach As Long
-        Dim e_f As Double
+        Dim s_prohod As Long
+        Dim s_otvet, G_otvet, s_ishodnoe, G_ishodnoe As Long
+        Dim kms As Double
 
-        _f = CLng(X_s_B.Text)
-        _fnach = CLng(X_s_C.Text)
-        Fosv = CLng(X_s_A.Text)
-        i = CLng(X_G_C.Text)
-        Gnach = CLng(X_G_A.Text)
+        s_prohod = CLng(X_s_B.Text)
+        s_otvet = CLng(X_s_C.Text)
+        s_ishodnoe = CLng(X_s_A.Text)
+        G_otvet = CLng(X_G_C.Text)
+        G_ishodnoe = CLng(X_G_A.Text)
 
-        e_f = uni_for(f_vs_ot, _f, _fnach, Fosv, i, Gnach)
-        X_kms_V_AC.Text = e_f
+        kms = uni_for(f_vs_ot, s_prohod, s_otvet, s_ishodnoe, G_otvet, G_ishodnoe)
+        X_kms_V_AC.Text = kms
 
         X_mes_V_AC.Text = Math.Round(CDec(CDbl(X_kms_V_AC.Text) * CDbl(X_din_C.Text)), 1)
     End Sub
 
     Private Sub X_ras_V_AD_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles X_ras_V_AD.Click
-        Dim _f As Long
-        Dim _fnach, i, Fosv, Gnach As Long
-        Dim e_f As Double
+        Dim s_prohod As Long
+        Dim s_otvet, G_otvet, s_ishodnoe, G_ishodnoe As Long
+        Dim kms As Double
 
-        _f = CLng(X_s_B.Text)
-        _fnach = CLng(X_s_D.Text)
-        Fosv = CLng(X_s_A.Text)
-        i = CLng(X_G_D.Text)
-        Gnach = CLng(X_G_A.Text)
+        s_prohod = CLng(X_s_B.Text)
+        s_otvet = CLng(X_s_D.Text)
+        s_ishodnoe = CLng(X_s_A.Text)
+        G_otvet = CLng(X_G_D.Text)
+        G_ishodnoe = CLng(X_G_A.Text)
 
-        e_f = uni_for(f_vs_ot, _f, _fnach, Fosv, i, Gnach)
+        kms = uni_for(f_vs_ot, s_prohod, s_otvet, s_ishodnoe, G_otvet, G_ishodnoe)
 
-        X_kms_V_AD.Text = e_f
+        X_kms_V_AD.Text = kms
 
         X_mes_V_AD.Text = Math.Round(CDec(CDbl(X_kms_V_AD.Text) * CDbl(X_din_D.Text)), 1)
     End Sub
