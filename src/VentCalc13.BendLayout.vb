@@ -3,7 +3,7 @@ Partial Public Class VentCalc13
 
 #Region " Windows Form Designer generated code "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeBendLayout()
         Me.Label114.Location = New System.Drawing.Point(12, 28)
         Me.Label114.Name = "Label114"
         Me.Label114.Size = New System.Drawing.Size(64, 16)

@@ -9,7 +9,7 @@ Partial Public Class VentCalc13
 	Inherits System.Windows.Forms.Form
 
 #Region "Windows Form Designer generated code "
-	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart6()
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeBranchLayout()
 		Me.Label33.Size = New System.Drawing.Size(36, 24)
 		Me.Label33.TabIndex = 3
 		Me.Label33.Text = "мм²"

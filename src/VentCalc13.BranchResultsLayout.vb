@@ -8,7 +8,7 @@ Partial Public Class VentCalc13
 
     'Required by the Windows Form Designer
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart7()
+    Private Sub InitializeBranchResultsLayout()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(VentCalc13))
         '
         'X_din_C

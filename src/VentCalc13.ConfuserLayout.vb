@@ -2,7 +2,7 @@ Partial Public Class VentCalc13
     Inherits System.Windows.Forms.Form
 
 #Region " Windows Form Designer generated code "
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart4()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeConfuserLayout()
 
         '
         'B21

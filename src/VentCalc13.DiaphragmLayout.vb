@@ -1,7 +1,7 @@
 Partial Public Class VentCalc13
     Inherits System.Windows.Forms.Form
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart11()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeDiaphragmLayout()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(VC13.VentCalc13))
         '
         'GroupBox36

@@ -3,7 +3,7 @@ Partial Public Class VentCalc13
 
 #Region " Windows Form Designer generated code "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart5()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeDuctLayout()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(VentCalc13))
         Me.Label97.TabIndex = 7
         Me.Label97.Text = "м³/ч"

@@ -7,7 +7,7 @@ Partial Public Class VentCalc13
 
 #Region " Windows Form Designer generated code "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart3()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeFittingButtonsLayout()
         '
         'Label165
         '

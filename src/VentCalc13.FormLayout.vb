@@ -9,7 +9,7 @@ Partial Public Class VentCalc13
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart12()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeFormLayout()
         Me.Label321.ForeColor = System.Drawing.Color.Navy
         Me.Label321.Location = New System.Drawing.Point(4, 140)
         Me.Label321.Name = "Label321"

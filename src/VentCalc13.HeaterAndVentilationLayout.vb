@@ -1,7 +1,7 @@
 Partial Public Class VentCalc13
     Inherits System.Windows.Forms.Form
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart9()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeHeaterAndVentilationLayout()
         '
         'GroupBox26
         '

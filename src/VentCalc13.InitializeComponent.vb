@@ -982,17 +982,17 @@ Partial Public Class VentCalc13
         '
         Me.Label114.BackColor = System.Drawing.Color.Transparent
         Me.Label114.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(204, Byte))
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
-        InitializeComponentPart6()
-        InitializeComponentPart7()
-        InitializeComponentPart8()
-        InitializeComponentPart9()
-        InitializeComponentPart10()
-        InitializeComponentPart11()
-        InitializeComponentPart12()
+        InitializeBendLayout()
+        InitializeFittingButtonsLayout()
+        InitializeConfuserLayout()
+        InitializeDuctLayout()
+        InitializeBranchLayout()
+        InitializeBranchResultsLayout()
+        InitializeMenuAndDuctListLayout()
+        InitializeHeaterAndVentilationLayout()
+        InitializeValveLayout()
+        InitializeDiaphragmLayout()
+        InitializeFormLayout()
     End Sub
 
 #End Region

@@ -2,7 +2,7 @@ Partial Public Class VentCalc13
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart8()
+    Private Sub InitializeMenuAndDuctListLayout()
         Me.Label4.Location = New System.Drawing.Point(4, 392)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(632, 4)

@@ -8,7 +8,7 @@ Partial Public Class VentCalc13
 
 #Region " Windows Form Designer generated code "
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart10()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeValveLayout()
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(VentCalc13))
         '
         'Label193
