@@ -3,18 +3,8 @@ Partial Public Class VentCalc13
 
 #Region " "
 
-    ''' <summary>
-    ''' Every field here is declared WithEvents, so a Handles clause on one of them stays bound to
-    ''' whichever control the field currently holds. Assigning a new control to the field moves
-    ''' those handlers to the new control and detaches them from the old one.
-    ''' </summary>
     Protected WithEvents Label57 As System.Windows.Forms.Label
     Protected WithEvents Label58 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Friend fields can be reached from any code in the assembly. The Protected fields can be
-    ''' reached only from this form and forms that inherit it. Changing either access level breaks
-    ''' compilation of any code that uses the field from outside the new scope.
-    ''' </summary>
     Friend WithEvents bet_8 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
     Friend WithEvents X_Combo_D As System.Windows.Forms.ComboBox

@@ -4,10 +4,6 @@ Partial Public Class VentCalc13
 
 #Region " Windows Form Designer generated code "
 
-    ''' <summary>
-    ''' The Windows Forms Designer rewrites this region whenever the form is edited in it, so
-    ''' changes made here by hand may be lost.
-    ''' </summary>
     Friend WithEvents B13 As System.Windows.Forms.Button
     Friend WithEvents B15 As System.Windows.Forms.Button
     Friend WithEvents B12 As System.Windows.Forms.Button
@@ -20,10 +16,6 @@ Partial Public Class VentCalc13
     Friend WithEvents bet_23 As System.Windows.Forms.Panel
     Friend WithEvents groupbox33 As System.Windows.Forms.GroupBox
     Friend WithEvents raschet_dk As System.Windows.Forms.Button
-    ''' <summary>
-    ''' Protected fields, unlike the Friend ones, can be reached from forms that inherit this class
-    ''' but not from other classes in the assembly.
-    ''' </summary>
     Protected WithEvents Label76 As System.Windows.Forms.Label
     Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
     Protected WithEvents Label72 As System.Windows.Forms.Label

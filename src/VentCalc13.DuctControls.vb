@@ -6,26 +6,13 @@ Imports System.Math
 Imports Microsoft.Win32
 Partial Public Class VentCalc13
 	Inherits System.Windows.Forms.Form
-	''' <summary>
-	''' Each control is declared WithEvents, so any handler bound to it with a Handles clause
-	''' follows this field. Assigning a different control to the field moves those handlers to the
-	''' new control.
-	''' </summary>
 	Protected WithEvents Label105 As System.Windows.Forms.Label
 	Protected WithEvents Label107 As System.Windows.Forms.Label
 	Protected WithEvents Label108 As System.Windows.Forms.Label
-	''' <summary>
-	''' Friend fields can be reached from any code in the same assembly, not only from this form.
-	''' Narrowing their access would break any such outside reference.
-	''' </summary>
 	Friend WithEvents mes_dk_d As System.Windows.Forms.TextBox
 	Friend WithEvents kms_dk_d As System.Windows.Forms.TextBox
 	Friend WithEvents Label98 As System.Windows.Forms.Label
 	Friend WithEvents t_dk As System.Windows.Forms.TextBox
-	''' <summary>
-	''' Protected fields stay visible to forms that inherit from this class. Making them Private
-	''' would hide them from those subclasses.
-	''' </summary>
 	Protected WithEvents Label99 As System.Windows.Forms.Label
 	Friend WithEvents bet_01 As System.Windows.Forms.Panel
 	Friend WithEvents LV As System.Windows.Forms.Label
@@ -42,10 +29,6 @@ Partial Public Class VentCalc13
 	Friend WithEvents tren As System.Windows.Forms.TextBox
 	Protected WithEvents Label49 As System.Windows.Forms.Label
 	Protected WithEvents Label50 As System.Windows.Forms.Label
-	''' <summary>
-	''' Handles clauses refer to these fields by name. Renaming a button field without updating its
-	''' handlers stops the project from compiling.
-	''' </summary>
 	Friend WithEvents podbor As System.Windows.Forms.Button
 	Friend WithEvents raschet As System.Windows.Forms.Button
 	Friend WithEvents toCAD As System.Windows.Forms.Button

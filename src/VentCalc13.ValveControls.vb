@@ -3,10 +3,6 @@ Partial Public Class VentCalc13
 
 #Region " Windows Form Designer generated code "
 
-    ''' <summary>
-    ''' WithEvents lets a handler attach through a Handles clause naming the field, so renaming or
-    ''' removing a field breaks every such clause.
-    ''' </summary>
     Friend WithEvents k_g As System.Windows.Forms.TextBox
     Friend WithEvents z_r As System.Windows.Forms.TextBox
     Friend WithEvents G_VE As System.Windows.Forms.TextBox
@@ -37,19 +33,11 @@ Partial Public Class VentCalc13
     Friend WithEvents Label113 As System.Windows.Forms.Label
     Friend WithEvents RASVE As System.Windows.Forms.Button
 
-    ''' <summary>
-    ''' The order of these declarations sets neither layout nor tab order; those come from each
-    ''' control's properties.
-    ''' </summary>
     Friend WithEvents bet_5 As System.Windows.Forms.Panel
     Friend WithEvents bet_4 As System.Windows.Forms.Panel
     Friend WithEvents GroupBox30 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
     Friend WithEvents Label276 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Protected fields are hidden from other classes in the assembly, while the Friend fields are
-    ''' open to them; changing either level changes who can read the control.
-    ''' </summary>
     Protected WithEvents Label277 As System.Windows.Forms.Label
     Protected WithEvents Label278 As System.Windows.Forms.Label
     Protected WithEvents Label279 As System.Windows.Forms.Label
@@ -85,16 +73,8 @@ Partial Public Class VentCalc13
     Friend WithEvents alfa_drkl As System.Windows.Forms.TextBox
     Friend WithEvents mes_drkl As System.Windows.Forms.TextBox
     Friend WithEvents kms_drkl As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' Windows Forms makes radio buttons that share a parent container mutually exclusive, so
-    ''' checking one of these clears the other only while both sit in the same panel or group box.
-    ''' </summary>
     Friend WithEvents Pryamaya_drkl As System.Windows.Forms.RadioButton
     Friend WithEvents Obratnaya_drkl As System.Windows.Forms.RadioButton
-    ''' <summary>
-    ''' Unlike the other damper fields around it, this one is Protected: only this form and forms
-    ''' derived from it can reach it, not other code in the assembly.
-    ''' </summary>
     Protected WithEvents data_drkl As System.Windows.Forms.TextBox
     Friend WithEvents raschet_drkl As System.Windows.Forms.Button
     Friend WithEvents g_drkl As System.Windows.Forms.TextBox

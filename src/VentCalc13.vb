@@ -1,27 +1,13 @@
 Partial Public Class VentCalc13
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Windows Forms needs a single-threaded apartment for the message loop, dialogs and clipboard.
-    ''' </summary>
     <STAThread()> _
     Public Shared Sub Main()
-        ' Blocks until this form closes, and closing it ends the application.
         Application.Run(New VentCalc13)
     End Sub
 
-    ''' <summary>
-    ''' Read once when the form is created, so later changes to the folder setting are not picked
-    ''' up.
-    ''' </summary>
     Dim dir As String = Environment.GetFolderPath(Environment.SpecialFolder.Templates)
-    ''' <summary>
-    ''' VB bounds are upper indices, so this holds 60 rows by 5 columns.
-    ''' </summary>
     Dim tbn(59, 4) As Double 'исчерпывающий массив преобразований БН
-    ''' <summary>
-    ''' Indices 0 to 90 inclusive, so 91 rows by 6 columns.
-    ''' </summary>
     Dim tdk(90, 5) As Double ' исчерпывающий массив данных о коэффициентах местных сопротивлений
     Dim Tips_DT As New DataTable("Tips") 'таблица в пространстве данных DataTable
     Dim Vozd_DT As New DataTable("Vozd")
@@ -34,9 +20,6 @@ Partial Public Class VentCalc13
     Dim find_tips As Integer = 2
     Dim find_sidea As Integer = 0
     Dim eto_podbor As Boolean = False
-    ''' <summary>
-    ''' The (0) bound applies to each name separately, giving three one-element Integer arrays.
-    ''' </summary>
     Dim poisk_s(0), poisk_d(0), poisk_db(0) As Integer
     Dim reclam As String = "Vent-Calc V1.3"
     Dim B_ravno_A As Boolean = False
@@ -48,26 +31,17 @@ Partial Public Class VentCalc13
     Dim min_fp, max_fp, min_fo, max_fo As Decimal
 
     Public Sub New()
-        ' The field initializers above run after this call and before InitializeComponent, so the
-        ' arrays and tables already exist while the controls are built.
         MyBase.New()
         InitializeComponent()
     End Sub
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Components are released only on an explicit Dispose, not on the finalizer path, and are
-        ' skipped when none were created.
         If disposing AndAlso components IsNot Nothing Then
             components.Dispose()
         End If
-        ' Always reached, so the base form frees its window handle and child controls.
         MyBase.Dispose(disposing)
     End Sub
 
-    ''' <summary>
-    ''' Handles clauses bind to whatever instance a WithEvents field holds, so assigning a new
-    ''' control moves its event handlers to it.
-    ''' </summary>
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents ImageList2 As System.Windows.Forms.ImageList
