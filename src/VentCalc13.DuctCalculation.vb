@@ -30,7 +30,6 @@ Partial Public Class VentCalc13
         Dim kper As Decimal = 0
         Dim f_p As Decimal
         Dim f_o As Decimal
-        Dim f_u As Decimal
         Dim g As Decimal
         'Расчетные коэффициенты из номограммы
 
@@ -49,7 +48,6 @@ Partial Public Class VentCalc13
         Dim kper As Decimal = 0
         Dim f_p As Decimal
         Dim f_o As Decimal
-        Dim f_u As Decimal
         Dim g As Decimal
         'Расчетные коэффициенты из номограммы
 
@@ -68,7 +66,6 @@ Partial Public Class VentCalc13
         Dim kper As Decimal = 0
         Dim f_p As Decimal
         Dim f_o As Decimal
-        Dim f_u As Decimal
         Dim g As Decimal
         'Расчетные коэффициенты из номограммы
 
@@ -87,7 +84,6 @@ Partial Public Class VentCalc13
         Dim kper As Decimal = 0
         Dim f_p As Decimal
         Dim f_o As Decimal
-        Dim f_u As Decimal
         Dim g As Decimal
         'Расчетные коэффициенты из номограммы
 
@@ -106,7 +102,6 @@ Partial Public Class VentCalc13
         Dim kper As Decimal = 0
         Dim f_p As Decimal
         Dim f_o As Decimal
-        Dim f_u As Decimal
         Dim g As Decimal
         'Расчетные коэффициенты из номограммы
 
@@ -149,18 +144,15 @@ Partial Public Class VentCalc13
 
     'Заполнение списка доступных воздуховодов - набор_воздуховодов
     Friend Sub create_vvs()
-        Dim mode As Short
         Dim ii As Short
         Dim imax As Short
         'Копируем весь список доступных в список для расчета!
         ReDim iocb(Vozd_DT.Rows.Count - 1)
 
-        mode = find_tips
-
-        ' Vozd_DT is split at Tips_DT.Rows.Count: mode 0 covers rows below that boundary, mode 1
-        ' the rows from it to the end, and mode 2 the whole table. Any other value leaves the
+        ' Vozd_DT is split at Tips_DT.Rows.Count: find_tips 0 covers rows below that boundary, 1
+        ' the rows from it to the end, and 2 the whole table. Any other value leaves the
         ' range as row 0 only.
-        Select Case mode
+        Select Case find_tips
             'Нужно найти только сечение
             Case 0
                 'При найденном сечении нужно искать все ТИПЫ
@@ -576,13 +568,10 @@ Partial Public Class VentCalc13
     Friend Function kol_voz() As Short
         Dim kk As Short
         Dim imax As Short
-        Dim mode As Short
 
         kol_voz = 0
         'Режим
-        mode = find_tips
-
-        Select Case mode
+        Select Case find_tips
             Case 0
                 'Только Сечение
                 kk = 0
@@ -614,14 +603,11 @@ Partial Public Class VentCalc13
     Private Function max_s() As Long
         Dim kk As Short
         Dim imax As Short
-        Dim mode As Short
 
         ' Stays 0 when no row in the range is flagged, which also makes maxmax_g 0.
         max_s = 0
         'Режим
-        mode = find_tips
-
-        Select Case mode
+        Select Case find_tips
             Case 0
                 'Только Сечение
                 kk = 0
@@ -650,12 +636,9 @@ Partial Public Class VentCalc13
     Private Function min_s() As Long
         Dim kk As Short
         Dim imax As Short
-        Dim mode As Short
 
         'Режим
-        mode = find_tips
-
-        Select Case mode
+        Select Case find_tips
             Case 0
                 'Только Сечение
                 kk = 0

@@ -187,7 +187,7 @@ Partial Public Class VentCalc13
         Dim i_1 As DataRow
         Dim temp_int16 As Int16
         Dim temp_bool As Boolean
-        Dim i, k_i, j, k_j, k As Int16
+        Dim i, k_i, j, k_j As Int16
         Dim PrimaryKey_TN(0) As DataColumn
         ' The key is removed while sorting because swapping values inside the key column briefly
         ' gives two rows the same size and would violate the constraint.
@@ -209,7 +209,6 @@ Partial Public Class VentCalc13
         PrimaryKey_TN(0) = Tips_DT.Columns("Тип")
         Tips_DT.PrimaryKey = PrimaryKey_TN
         Vozd_DT.Clear()
-        k = k_i
         ' With an empty size table k_i is -1 and both tables stay empty.
         For i = 0 To k_i
             i_1 = Vozd_DT.NewRow
@@ -227,7 +226,6 @@ Partial Public Class VentCalc13
             ' Starting at j gives each pair once, smaller size first, squares included: n sizes
             ' give n(n+1)/2 rows, 210 for the 20 defaults.
             For k_j = j To k_i
-                k = k + 1
                 i_1 = Vozd_DT.NewRow
                 ' The labels cannot clash with the round rows, which carry the "   Ø " prefix.
                 i_1.Item("u") = Tips_DT.Rows(j).Item("Тип") & " x " & Tips_DT.Rows(k_j).Item("Тип")

@@ -624,7 +624,6 @@ Partial Public Class VentCalc13
 
             If zfnaf_drd.Checked = True Then
 
-                Dim tip As Short = Tips_DT.Rows((Vozd_DT.Rows(iocb(ComboBox10.SelectedIndex))("a")))("Тип")
                 Dim st As Decimal = data_drd.Text
 
                 If st > 1 Then st = 1
