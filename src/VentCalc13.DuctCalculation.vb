@@ -245,7 +245,7 @@ Partial Public Class VentCalc13
 
     'Максимально допустимая скорость V м/с - ввод с клавиатуры - программа берет значение в диапазоне 0.01 - 15
     Private Function v_max_rasch() As Decimal
-        If vmax.Text = "" Then vmax.Text = "15"
+        If vmax.Text = "" Then vmax.Text = CStr(maxmax_v)
         v_max_rasch = CDec(vmax.Text)
 
         ' The lower bound keeps s_rasch from dividing by zero.
@@ -549,7 +549,7 @@ Partial Public Class VentCalc13
             ' with maxmax_g at this velocity.
             vmax.Text = CStr(VV)
             t.Text = CStr(TT)
-            ComboBox1.SelectedIndex = ComboBox1.Items.IndexOf(Vozd_DT.Rows(CInt(IndexV))("u"))
+            ComboBox1.SelectedIndex = ComboBox1.Items.IndexOf(Vozd_DT.Rows(IndexV)("u"))
             ComboBox1.Refresh()
             ComboBox2.Text = CStr(sh)
             sum.Text = CStr(ZZ)

@@ -20,7 +20,7 @@ Partial Public Class VentCalc13
         ' return at once, so the shared fields below can change without side effects.
         eto_podbor = True
 
-        vmax.Text = "15"
+        vmax.Text = CStr(maxmax_v)
         g.Text = G_VE.Text
         t.Text = t_v.Text
 
@@ -285,8 +285,8 @@ Partial Public Class VentCalc13
         vmax.Text = vmax_drkl.Text
         t.Text = t_drkl.Text
         ComboBox2.Text = "0,1"
-        sum.Text = CStr(0)
-        L.Text = CStr(0)
+        sum.Text = 0
+        L.Text = 0
         press(1)
         eto_podbor = True
         ' eto_podbor must be True before this assignment and the copies below. Otherwise ComboBox8
@@ -355,8 +355,8 @@ Partial Public Class VentCalc13
         vmax.Text = vmax_drkl.Text
         t.Text = t_drkl.Text
         ComboBox2.Text = "0,1"
-        sum.Text = CStr(0)
-        L.Text = CStr(0)
+        sum.Text = 0
+        L.Text = 0
         ComboBox1.SelectedIndex = ComboBox8.SelectedIndex
         press(2)
         eto_podbor = True
@@ -464,8 +464,8 @@ Partial Public Class VentCalc13
         vmax.Text = vmax_drd.Text
         t.Text = t_drd.Text
         ComboBox2.Text = "0,1"
-        sum.Text = CStr(0)
-        L.Text = CStr(0)
+        sum.Text = 0
+        L.Text = 0
         press(1)
         eto_podbor = True
         ComboBox10.SelectedIndex = ComboBox1.SelectedIndex
@@ -512,8 +512,8 @@ Partial Public Class VentCalc13
         vmax.Text = vmax_drd.Text
         t.Text = t_drd.Text
         ComboBox2.Text = "0,1"
-        sum.Text = CStr(0)
-        L.Text = CStr(0)
+        sum.Text = 0
+        L.Text = 0
         ComboBox1.SelectedIndex = ComboBox10.SelectedIndex
         press(2)
         eto_podbor = True
