@@ -394,8 +394,8 @@ Partial Public Class VentCalc13
 #Region "Ответвления по ВСН"
 
     Private Sub testelement() 'Проверка элементов
-        Dim isOK As Byte ' Результат проверки Fо(c)
-        Dim isOKc As Byte ' Результат проверки Fп
+        Dim isOKc As Byte ' Результат проверки Fо(c)
+        Dim isOKp As Byte ' Результат проверки Fп
         Dim isOKd As Byte ' Результат проверки Fо(d)
 
         Dim s_prohod As Long ' Сечение протока
@@ -407,11 +407,11 @@ Partial Public Class VentCalc13
         Dim G_otvet1 As Long ' Расход 1 ответвления
         Dim G_otvet2 As Long ' Расход 2 ответвления
 
-        Dim test1 As Decimal ' Первый тест
-        Dim test2 As Decimal ' Второй тест
-        Dim test3 As Decimal ' Третий тест
-        Dim test4 As Decimal ' Четвертый тест
-        Dim test5 As Decimal ' Пятый тест
+        Dim F_p As Decimal ' Fп
+        Dim F_o_c As Decimal ' Fо(c)
+        Dim L_o_c As Decimal ' Lо(c)
+        Dim F_o_d As Decimal ' Fо(d)
+        Dim L_o_d As Decimal ' Lо(d)
 
         ' Normalising the fields below must not start a recalculation.
         eto_podbor = True
@@ -462,8 +462,8 @@ Partial Public Class VentCalc13
         G_ishodnoe = CLng(X_G_A.Text)
         G_prohod = CLng(X_G_B.Text)
 
+        isOKp = 0
         isOKc = 0
-        isOK = 0
         isOKd = 0
 
         ' The balance is an exact integer test. For example, 1000 = 600 + 400 + 0 passes, and 1000
@@ -515,51 +515,51 @@ Partial Public Class VentCalc13
 
         ' Ratios are rounded to 2 places before the limit test. For example, with F_B 300 and F_A
         ' 400, Fп = 0.75. A ratio beyond a limit by less than 0.005 therefore passes.
-        test1 = Math.Round(CDec(s_prohod / s_ishodnoe), 2)
-        test2 = Math.Round(CDec(s_otvet_1 / s_ishodnoe), 2)
+        F_p = Math.Round(CDec(s_prohod / s_ishodnoe), 2)
+        F_o_c = Math.Round(CDec(s_otvet_1 / s_ishodnoe), 2)
         ' The flow ratios are only reported, never range-checked. For example, 400 / 1000 gives
         ' Lо(c) = 0.4.
-        test3 = Math.Round(CDec(G_otvet1 / G_ishodnoe), 2)
-        test4 = Math.Round(CDec(s_otvet_2 / s_ishodnoe), 2)
-        test5 = Math.Round(CDec(G_otvet2 / G_ishodnoe), 2)
+        L_o_c = Math.Round(CDec(G_otvet1 / G_ishodnoe), 2)
+        F_o_d = Math.Round(CDec(s_otvet_2 / s_ishodnoe), 2)
+        L_o_d = Math.Round(CDec(G_otvet2 / G_ishodnoe), 2)
 
         ' Each result code means: 0 in range, 1 below the minimum (enlarge the section), 2 above
         ' the maximum (reduce it).
-        If test1 < min_fp Then isOKc = 1
-        If test1 > max_fp Then isOKc = 2
+        If F_p < min_fp Then isOKp = 1
+        If F_p > max_fp Then isOKp = 2
 
-        If test2 < min_fo Then isOK = 1
-        If test2 > max_fo Then isOK = 2
+        If F_o_c < min_fo Then isOKc = 1
+        If F_o_c > max_fo Then isOKc = 2
 
         ' Leg D is checked only when its controls are shown.
-        If test4 < min_fo And X_DDD.Visible Then isOKd = 1
-        If test4 > max_fo And X_DDD.Visible Then isOKd = 2
+        If F_o_d < min_fo And X_DDD.Visible Then isOKd = 1
+        If F_o_d > max_fo And X_DDD.Visible Then isOKd = 2
 
         OUTTEXT8.AppendText("Расчет ответвления по ВСН 353-86" & vbNewLine)
         OUTTEXT8.AppendText("<Контрольные данные>:" & vbNewLine)
         OUTTEXT8.AppendText(r_dann8)
         OUTTEXT8.AppendText("<Расчетные данные>:" & vbNewLine)
-        OUTTEXT8.AppendText("Fп = " & test1 & vbNewLine)
-        OUTTEXT8.AppendText("Fо(c) = " & test2 & vbNewLine)
-        OUTTEXT8.AppendText("Lо(c) = " & test3 & vbNewLine)
+        OUTTEXT8.AppendText("Fп = " & F_p & vbNewLine)
+        OUTTEXT8.AppendText("Fо(c) = " & F_o_c & vbNewLine)
+        OUTTEXT8.AppendText("Lо(c) = " & L_o_c & vbNewLine)
         If X_DDD.Visible Then
-            OUTTEXT8.AppendText("Fо(d) = " & test4 & vbNewLine)
-            OUTTEXT8.AppendText("Lо(d) = " & test5 & vbNewLine)
+            OUTTEXT8.AppendText("Fо(d) = " & F_o_d & vbNewLine)
+            OUTTEXT8.AppendText("Lо(d) = " & L_o_d & vbNewLine)
         End If
         OUTTEXT8.AppendText("*(c)или(d)-ответвления см.рис." & vbNewLine)
 
-        If Not isOKc = 0 Then
+        If Not isOKp = 0 Then
             OUTTEXT8.AppendText("***ОШИБКА ***" & vbNewLine)
             OUTTEXT8.AppendText("Fп - вне допустимого диапазона значений" & vbNewLine)
-            If isOKc = 1 Then OUTTEXT8.AppendText("/Требуется увеличить сечение протока [B]/" & vbNewLine)
-            If isOKc = 2 Then OUTTEXT8.AppendText("/Требуется уменьшить сечение протока [B]/" & vbNewLine)
+            If isOKp = 1 Then OUTTEXT8.AppendText("/Требуется увеличить сечение протока [B]/" & vbNewLine)
+            If isOKp = 2 Then OUTTEXT8.AppendText("/Требуется уменьшить сечение протока [B]/" & vbNewLine)
         End If
 
-        If Not isOK = 0 Then
+        If Not isOKc = 0 Then
             OUTTEXT8.AppendText("***ОШИБКА ***" & vbNewLine)
             OUTTEXT8.AppendText("Fо(c) - вне допустимого диапазона значений" & vbNewLine)
-            If isOK = 1 Then OUTTEXT8.AppendText("/Требуется увеличить сечение ответвления [C]/" & vbNewLine)
-            If isOK = 2 Then OUTTEXT8.AppendText("/Требуется уменьшить сечение ответвления [C]/" & vbNewLine)
+            If isOKc = 1 Then OUTTEXT8.AppendText("/Требуется увеличить сечение ответвления [C]/" & vbNewLine)
+            If isOKc = 2 Then OUTTEXT8.AppendText("/Требуется уменьшить сечение ответвления [C]/" & vbNewLine)
         End If
 
         If Not isOKd = 0 Then
@@ -571,7 +571,7 @@ Partial Public Class VentCalc13
 
         ' The buttons open only when all three area ratios are in range. All six are enabled,
         ' including those for hidden legs.
-        If (isOKc + isOK + isOKd) = 0 Then
+        If (isOKp + isOKc + isOKd) = 0 Then
             X_ras_N_AB.Enabled = True
             X_ras_N_AC.Enabled = True
             X_ras_N_AD.Enabled = True

@@ -282,11 +282,11 @@ Partial Public Class VentCalc13
     'Mode = 1 - происходит поиск Воздуховода по Раcчетному сечению с учетом размерного ряда
     'Mode = 2 - происходит поиск Воздуховода по Типу с учетом размерного ряда
     Private Function get_indexofvoz(ByVal mode As Byte) As Decimal
-        Dim vvv As Decimal
+        Dim ind_vozd As Decimal
         Dim kk As Short, imax As Short
 
         'Вернем общий индекс по найденным расчетам
-        vvv = -1
+        ind_vozd = -1
         'Найдем номер точки в отсортированном массиве общего перечня воздуховодов, где S >= S_расчетному
         Dim i_raschsech As Integer = CInt(s_rasch())
 
@@ -304,7 +304,7 @@ Partial Public Class VentCalc13
                             ' so this is the smallest fitting duct only while poisk_s ascends
                             ' within the range.
                             If poisk_s(i) >= i_raschsech Then
-                                vvv = i
+                                ind_vozd = i
                                 Exit For
                             End If
                         Next i
@@ -317,15 +317,15 @@ Partial Public Class VentCalc13
                                 ' A nonzero find_sidea also requires poisk_d or poisk_db to equal
                                 ' it; 0 turns this filter off.
                                 If find_sidea = 0 Then
-                                    vvv = i
+                                    ind_vozd = i
                                     Exit For
                                 Else
                                     If poisk_d(i) = find_sidea Then
-                                        vvv = i
+                                        ind_vozd = i
                                         Exit For
                                     Else
                                         If poisk_db(i) = find_sidea Then
-                                            vvv = i
+                                            ind_vozd = i
                                             Exit For
                                         End If
                                     End If
@@ -338,7 +338,7 @@ Partial Public Class VentCalc13
 
                         For i As Short = kk To imax
                             If poisk_s(i) >= i_raschsech Then
-                                vvv = i
+                                ind_vozd = i
                                 Exit For
                             End If
                         Next i
@@ -346,10 +346,10 @@ Partial Public Class VentCalc13
 
             Case 2
                 'Из Воздуховода в индекс таблицы воздуховодов
-                vvv = CInt(iocb(ComboBox1.Items.IndexOf(ComboBox1.Text)))
+                ind_vozd = iocb(ComboBox1.Items.IndexOf(ComboBox1.Text))
         End Select
 
-        get_indexofvoz = vvv
+        get_indexofvoz = ind_vozd
     End Function
 
     'Функция возвращает стандартное сечение S (мм2) расчётного Воздуховода с учетом размерного ряда

@@ -406,8 +406,8 @@ Partial Public Class VentCalc13
             '=========================================================================================
             Dim h As Short '    погасить давление
             Dim m As Short '     высота травер
-            Dim X As Decimal
-            Dim J As Decimal
+            Dim kms As Decimal
+            Dim mesp As Decimal
 
             m = ComboBox7.SelectedItem
             h = data_drkl.Text
@@ -415,13 +415,13 @@ Partial Public Class VentCalc13
             ' Takes the smallest whole angle whose loss reaches the pressure to absorb. If no
             ' angle up to 90 reaches it, no output field is written.
             For i As Short = 0 To 90
-                X = tdk(i, m)
-                J = X * CDec(z_drkl.Text)
+                kms = tdk(i, m)
+                mesp = kms * CDec(z_drkl.Text)
 
-                If h <= J Then
+                If h <= mesp Then
                     alfa_drkl.Text = CStr(i)
-                    kms_drkl.Text = X
-                    mes_drkl.Text = Math.Round(J, 1)
+                    kms_drkl.Text = kms
+                    mes_drkl.Text = Math.Round(mesp, 1)
                     Exit Sub
                 End If
             Next
