@@ -48,13 +48,11 @@ Partial Public Class VentCalc13
         eto_podbor = False
     End Sub
     Private Sub poisk_init()
-        ' The three arrays run parallel to the Vozd_DT rows, one entry per row. ReDim without
-        ' Preserve clears them. An empty table gives arrays of length zero, and both loops are
-        ' then skipped.
+        ' The three arrays run parallel to the Vozd_DT rows, one entry per row. An empty table
+        ' gives arrays of length zero, and both loops are then skipped.
         ReDim poisk_s(Vozd_DT.Rows.Count - 1)
         ReDim poisk_d(Vozd_DT.Rows.Count - 1)
         ReDim poisk_db(Vozd_DT.Rows.Count - 1)
-        ' io is Short, so the loops reach at most 32767 rows; a larger table overflows.
         Dim io As Short
         For io = 0 To Vozd_DT.Rows.Count - 1
             poisk_s(io) = 0
@@ -73,9 +71,8 @@ Partial Public Class VentCalc13
         Next
     End Sub
     ''' <summary>
-    ''' tbo is late bound under Option Strict Off, so any sender with a Text property works. Only
-    ''' keys typed into the control come here; text set from code is never checked. A mode other
-    ''' than 1, 2 or 4 lets every key through.
+    ''' Only keys typed into the control come here; text set from code is never checked. A mode
+    ''' other than 1, 2 or 4 lets every key through.
     ''' </summary>
     Private Sub testkey(ByRef keypes As KeyPressEventArgs, ByVal mode As Byte, ByRef tbo As Object)
         ' testkey(e,1)- только целые числа

@@ -28,7 +28,6 @@ Partial Public Class VentCalc13
             Dim i As Long
             Dim fileName As String
             Dim fileNum As Integer
-            ' CShort throws for more than 32767 entries.
             Dim count As Short = CShort(value.Count)
             fileNum = FreeFile()
             fileName = dir & "\" & flnm & ".lst"
@@ -92,7 +91,6 @@ Partial Public Class VentCalc13
     End Sub
 
     Private Sub m_k_8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles m_k_8.Click
-        ' End stops the process at once, without raising the form's closing events.
         hideall()
         End
     End Sub
@@ -163,9 +161,9 @@ Partial Public Class VentCalc13
             If Tips_DT.Rows(Vozd_DT.Rows(k)("b"))("Тип") / Tips_DT.Rows(Vozd_DT.Rows(k)("a"))("Тип") <= Tips_DT.Rows(vv_delitel)("Тип") / 100 Then
                 score = score + 1
             End If
-            ' And binds tighter than Or. The first Tips_DT.Rows.Count rows are the round ducts and
-            ' pass when round ducts are on (kr_pr 1 or 3); the rectangular rows after them pass
-            ' when rectangular ducts are on (2 or 3).
+            ' The first Tips_DT.Rows.Count rows are the round ducts and pass when round ducts are
+            ' on (kr_pr 1 or 3); the rectangular rows after them pass when rectangular ducts are on
+            ' (2 or 3).
             If k < Tips_DT.Rows.Count And (kr_pr = 1 Or kr_pr = 3) Or k >= Tips_DT.Rows.Count And (kr_pr = 2 Or kr_pr = 3) Then
                 score = score + 1
             End If
@@ -626,8 +624,8 @@ Partial Public Class VentCalc13
         Dim rel_o As Decimal = Decimal.Round(CDec(s_o / s_u), 2)
         Dim rel_g As Decimal = Decimal.Round(CDec(g_o / g_u), 2)
         Dim rez As Decimal = 0
-        ' The ^ operator works in Double, so the whole expression is Double until CDec. rel_g = 1
-        ' divides by zero. A negative rel_o from a negative ratio has no real square root.
+        ' rel_g = 1 divides by zero. A negative rel_o from a negative ratio has no real square
+        ' root.
         rez = CDec((1 - rel_p ^ 0.5 + 0.5 * rel_g + 0.05) * (1.7 + (1 / (2 * rel_o) - 1) * rel_g - ((rel_p + rel_o) * rel_g) ^ 0.5) * (rel_p / (1 - rel_g)) ^ 2)
         ' The result is rounded again to two places, so callers never see more precision than the
         ' rounded ratios justify.

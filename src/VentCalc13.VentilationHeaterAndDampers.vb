@@ -184,7 +184,6 @@ Partial Public Class VentCalc13
             KAL_L.Text = L
             KAL_tn.Text = tn
             KAL_tv.Text = tv
-            ' Math.Round on Decimal rounds a midpoint to the even digit.
             KAL_Q.Text = Math.Round(Q, 1)
 
             '=================  СУХАЯ ЧАСТЬ
